@@ -755,3 +755,206 @@ Public Class AviationVoiceDataSet
         End Property
     End Class
 End Class
+
+Namespace AviationVoiceDataSetTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save the stations.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class stationsTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private Const selectStations As String = "SELECT ID, Identifier, Type, Frequency, address, Lat, Lon FROM stations"
+        
+        Private _adapter As Global.Mono.Data.Sqlite.SqliteDataAdapter
+        
+        Private _connection As Global.Mono.Data.Sqlite.SqliteConnection
+        
+        Private _commandCollection() As Global.Mono.Data.Sqlite.SqliteCommand
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private ReadOnly Property Adapter() As Global.Mono.Data.Sqlite.SqliteDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend ReadOnly Property Connection() As Global.Mono.Data.Sqlite.SqliteConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me._connection = New Global.Mono.Data.Sqlite.SqliteConnection(Global.WindowsApplication1.My.MySettings.Default.AviationVoiceConnectionString)
+                End If
+                Return Me._connection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Function NewCommand(ByVal commandText As String, ByVal ParamArray parameters() As Global.Mono.Data.Sqlite.SqliteParameter) As Global.Mono.Data.Sqlite.SqliteCommand
+            Dim command As Global.Mono.Data.Sqlite.SqliteCommand = New Global.Mono.Data.Sqlite.SqliteCommand(commandText, Me.Connection)
+            command.Parameters.AddRange(parameters)
+            Return command
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Function NewParameter(ByVal sourceColumn As String, Optional ByVal sourceVersion As Global.System.Data.DataRowVersion = Global.System.Data.DataRowVersion.Current) As Global.Mono.Data.Sqlite.SqliteParameter
+            Dim name As String = sourceColumn
+            If (sourceVersion = Global.System.Data.DataRowVersion.Original) Then
+                name = "Original_" & sourceColumn
+            End If
+            Dim parameter As Global.Mono.Data.Sqlite.SqliteParameter = New Global.Mono.Data.Sqlite.SqliteParameter("@" & name)
+            parameter.SourceColumn = sourceColumn
+            parameter.SourceVersion = sourceVersion
+            Return parameter
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Function NewRowParameters() As Global.Mono.Data.Sqlite.SqliteParameter()
+            Return New Global.Mono.Data.Sqlite.SqliteParameter() {Me.NewParameter("Identifier"), Me.NewParameter("Type"), Me.NewParameter("Frequency"), Me.NewParameter("address"), Me.NewParameter("Lat"), Me.NewParameter("Lon")}
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitAdapter()
+            Me._adapter = New Global.Mono.Data.Sqlite.SqliteDataAdapter()
+            'The added row reads its ID back from the database.
+            Me._adapter.InsertCommand = Me.NewCommand("INSERT INTO stations (Identifier, Type, Frequency, address, Lat, Lon) VALUES (@Identifier, @Type, @Frequency, @address, @Lat, @Lon);"& _ 
+                " " & selectStations & " WHERE ID = last_insert_rowid()", Me.NewRowParameters)
+            Me._adapter.InsertCommand.UpdatedRowSource = Global.System.Data.UpdateRowSource.FirstReturnedRecord
+            Me._adapter.UpdateCommand = Me.NewCommand("UPDATE stations SET Identifier = @Identifier, Type = @Type, Frequency = @Frequency, address = @address, Lat = @Lat, Lon = @Lon"& _ 
+                " WHERE ID = @Original_ID", Me.NewRowParameters)
+            Me._adapter.UpdateCommand.Parameters.Add(Me.NewParameter("ID", Global.System.Data.DataRowVersion.Original))
+            Me._adapter.DeleteCommand = Me.NewCommand("DELETE FROM stations WHERE ID = @Original_ID", Me.NewParameter("ID", Global.System.Data.DataRowVersion.Original))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected ReadOnly Property CommandCollection() As Global.Mono.Data.Sqlite.SqliteCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me._commandCollection = New Global.Mono.Data.Sqlite.SqliteCommand() {Me.NewCommand(selectStations), Me.NewCommand(selectStations & " WHERE Frequency = @Frequency", New Global.Mono.Data.Sqlite.SqliteParameter("@Frequency"))}
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Overloads Function Fill(ByVal dataTable As AviationVoiceDataSet.stationsDataTable) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return Me.Adapter.Fill(dataTable)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Overloads Function FillByFrequency(ByVal dataTable As AviationVoiceDataSet.stationsDataTable, ByVal Frequency As String) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(1)
+            Me.Adapter.SelectCommand.Parameters(0).Value = Frequency
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return Me.Adapter.Fill(dataTable)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Overloads Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(dataRows)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Writes the DataSet's changes to the database through its table adapters.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class TableAdapterManager
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _updateOrder As UpdateOrderOption
+        
+        Private _stationsTableAdapter As stationsTableAdapter
+        
+        Private _backupDataSetBeforeUpdate As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property UpdateOrder() As UpdateOrderOption
+            Get
+                Return Me._updateOrder
+            End Get
+            Set
+                Me._updateOrder = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property stationsTableAdapter() As stationsTableAdapter
+            Get
+                Return Me._stationsTableAdapter
+            End Get
+            Set
+                Me._stationsTableAdapter = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property BackupDataSetBeforeUpdate() As Boolean
+            Get
+                Return Me._backupDataSetBeforeUpdate
+            End Get
+            Set
+                Me._backupDataSetBeforeUpdate = value
+            End Set
+        End Property
+        
+        '''<summary>
+        '''Writes the added, then the changed, then the deleted rows.
+        '''</summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function UpdateAll(ByVal dataSet As AviationVoiceDataSet) As Integer
+            If (dataSet.HasChanges = false) Then
+                Return 0
+            End If
+            Dim backupDataSet As Global.System.Data.DataSet = Nothing
+            If Me.BackupDataSetBeforeUpdate Then
+                backupDataSet = dataSet.Copy
+            End If
+            Dim result As Integer = 0
+            Try 
+                For Each state As Global.System.Data.DataViewRowState In New Global.System.Data.DataViewRowState() {Global.System.Data.DataViewRowState.Added, Global.System.Data.DataViewRowState.ModifiedCurrent, Global.System.Data.DataViewRowState.Deleted}
+                    result = (result + Me._stationsTableAdapter.Update(dataSet.stations.Select(Nothing, Nothing, state)))
+                Next
+            Catch
+                If (Not (backupDataSet) Is Nothing) Then
+                    dataSet.Clear
+                    dataSet.Merge(backupDataSet)
+                End If
+                Throw
+            End Try
+            Return result
+        End Function
+        
+        '''<summary>
+        '''Update Order Option
+        '''</summary>
+        Public Enum UpdateOrderOption
+            
+            InsertUpdateDelete = 0
+        End Enum
+    End Class
+End Namespace

@@ -83,7 +83,6 @@ Partial Class DataForm
         Me.StationsBindingNavigator.Size = New System.Drawing.Size(671, 25)
         Me.StationsBindingNavigator.TabIndex = 0
         Me.StationsBindingNavigator.Text = "BindingNavigator1"
-        Me.StationsBindingNavigator.Visible = False
         '
         'BindingNavigatorAddNewItem
         '
@@ -202,6 +201,7 @@ Partial Class DataForm
         '
         'StationsDataGridView
         '
+        Me.StationsDataGridView.AllowUserToAddRows = False
         Me.StationsDataGridView.AutoGenerateColumns = False
         Me.StationsDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.StationsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7})

@@ -20,14 +20,14 @@ Public Class DataForm
         End Try
     End Sub
 
-    Private Sub StationsDataGridView_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub StationsDataGridView_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles StationsDataGridView.CellContentDoubleClick
         Dim rowIndex As Integer = StationsDataGridView.CurrentRow.Index
         ' Column 4 is bound to address; reordering the grid's columns changes what opens.
         Form1.MyWebbrowser.Navigate(StationsDataGridView(4, rowIndex).Value.ToString())
         Me.Close()
     End Sub
 
-    Private Sub FrequencyToolStripTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FrequencyToolStripTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FrequencyToolStripTextBox1.TextChanged
         FillByFrequencyToolStripButton.PerformClick()
     End Sub
 

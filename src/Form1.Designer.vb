@@ -158,6 +158,7 @@ Partial Class Form1
         'StationsDataGridView
         '
         Me.StationsDataGridView.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.StationsDataGridView.AllowUserToAddRows = False
         Me.StationsDataGridView.AutoGenerateColumns = False
         Me.StationsDataGridView.BackgroundColor = System.Drawing.SystemColors.Window
         Me.StationsDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

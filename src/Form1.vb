@@ -94,6 +94,19 @@ Public Class Form1
         Me.Text = "Exception received: " & data.dwException.ToString
     End Sub
 
+    Private Sub fsx_simconnect_OnRecvSimobjectDataBytype(ByVal sender As Microsoft.FlightSimulator.SimConnect.SimConnect, ByVal data As Microsoft.FlightSimulator.SimConnect.SIMCONNECT_RECV_SIMOBJECT_DATA_BYTYPE)
+        If data.dwRequestID = DataRequests.Request_1 Then
+            Dim s1 As Struct1 = CType(data.dwData(0), Struct1)
+            ' Invariant text with a '.', which Val reads back: the frequency in MHz (stations store
+            ' it the same way, 118.300) and the position in decimal degrees.
+            Latitude = s1.Lat.ToString("0.######", Globalization.CultureInfo.InvariantCulture)
+            Longitude = s1.Lon.ToString("0.######", Globalization.CultureInfo.InvariantCulture)
+            Label11.Text = Latitude
+            Label12.Text = Longitude
+            Label1.Text = (s1.Com1A / 1000).ToString("0.000", Globalization.CultureInfo.InvariantCulture)
+        End If
+    End Sub
+
     Private Sub Form1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
         'Dispose serverconnection 
