@@ -193,7 +193,7 @@ Partial Class DataForm
         '
         'TextBox1
         '
-        Me.TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StationsBindingSource, "address", True))
+        Me.TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StationsBindingSource, "address", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox1.Location = New System.Drawing.Point(0, 242)
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(259, 20)

@@ -2,7 +2,8 @@ Public Class DataForm
 
     Private Sub StationsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StationsBindingNavigatorSaveItem.Click
         ' Validate and EndEdit push any pending edit into the DataSet, or UpdateAll misses the row
-        ' being edited.
+        ' being edited. Mono's Validate does nothing, so the grid ends its cell edit itself.
+        Me.StationsDataGridView.EndEdit()
         Me.Validate()
         Me.StationsBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.AviationVoiceDataSet)

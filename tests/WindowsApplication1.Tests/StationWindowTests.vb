@@ -39,10 +39,12 @@ Public Class StationWindowTests
         stations.BindingNavigatorAddNewItem.PerformClick()
         grid.CurrentCell = grid(1, 3)
         grid(1, 3).Value = "EGKK"
-        grid(3, 3).Value = "121.950"
+        grid.CurrentCell = grid(4, 3)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = "http://egkk.test/"
         stations.StationsBindingNavigatorSaveItem.PerformClick()
         Assert.Equal("4", grid(0, 3).Value.ToString())
-        Assert.Equal("EGKK", Query("SELECT Identifier FROM stations WHERE Frequency = '121.950'"))
+        Assert.Equal("EGKK", Query("SELECT Identifier FROM stations WHERE address = 'http://egkk.test/'"))
 
         grid(1, 3).Value = "EGKR"
         stations.StationsBindingSource.Position = 1
