@@ -7,6 +7,8 @@ Public Class DataForm
         Me.Validate()
         Me.StationsBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.AviationVoiceDataSet)
+        ' Mono's grid shows a committed new row twice; a reset lays the rows out again from the list.
+        Me.StationsBindingSource.ResetBindings(False)
     End Sub
 
     Private Sub DataForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

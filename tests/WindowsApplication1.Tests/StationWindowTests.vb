@@ -43,6 +43,7 @@ Public Class StationWindowTests
         grid.BeginEdit(True)
         grid.EditingControl.Text = "http://egkk.test/"
         stations.StationsBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal(4, grid.Rows.Count)
         Assert.Equal("4", grid(0, 3).Value.ToString())
         Assert.Equal("EGKK", Query("SELECT Identifier FROM stations WHERE address = 'http://egkk.test/'"))
 
