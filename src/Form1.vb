@@ -258,7 +258,7 @@ Public Class Form1
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         distance()
     End Sub
-    Private Sub StationsDataGridView_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles StationsDataGridView.CellContentDoubleClick
+    Private Sub StationsDataGridView_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles StationsDataGridView.CellDoubleClick
         Dim xRowIdx As Integer
         xRowIdx = StationsDataGridView.CurrentRow.Index
         ' Column index 4 is the address column.

@@ -91,7 +91,7 @@ Public Class MainWindowTests
         main.Label12.Text = "-0.4"
         main.StationsDataGridView.CurrentCell = main.StationsDataGridView(1, 0)
         opened.Clear()
-        Raise(main.StationsDataGridView, "OnCellContentDoubleClick", New DataGridViewCellEventArgs(1, 0))
+        Raise(main.StationsDataGridView, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 0))
         Raise(main.LinkLabel1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(main.LinkLabel1.Links(0)))
 
         Assert.Equal({"http://egll.test/", "http://www.liveatc.net"}, opened)

@@ -26,7 +26,7 @@ Public Class StationWindowTests
 
         opened.Clear()
         stations.StationsDataGridView.CurrentCell = stations.StationsDataGridView(1, 0)
-        Raise(stations.StationsDataGridView, "OnCellContentDoubleClick", New DataGridViewCellEventArgs(1, 0))
+        Raise(stations.StationsDataGridView, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 0))
         Assert.Equal({"http://far.test/", "http://far.test/"}, opened)
         Assert.True(stations.IsDisposed)
     End Sub
