@@ -22,6 +22,9 @@ Public Class MainWindowTests
         Assert.Equal("118.300", main.Label1.Text)
         Assert.Equal("51.5", main.Label11.Text)
         Assert.Equal("-0.4", main.Label12.Text)
+
+        main.Close()
+        Assert.Equal("Connection closed", main.Text)
     End Sub
 
     <Fact>
