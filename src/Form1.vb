@@ -22,7 +22,7 @@ Public Class Form1
         Struct1
     End Enum
     ''' <summary>
-    ''' Pack=1 sequential layout; the fields follow AddToDataDefinition order (datum IDs 0, 1, 2),
+    ''' Pack=1 sequential layout; the fields follow AddToDataDefinition order (datum IDs 0 to 3),
     ''' so reordering either side mismatches the values.
     ''' </summary>
     <StructLayout(LayoutKind.Sequential, CharSet:=CharSet.Ansi, Pack:=1)> _
@@ -30,6 +30,7 @@ Public Class Form1
         Public Com1A As Double
         Public Lat As Double
         Public Lon As Double
+        Public ComAvailable As Double
     End Structure
     Private Latitude As String
     Private Longitude As String
