@@ -23,7 +23,7 @@ Public Class DataForm
         End Try
     End Sub
 
-    Private Sub StationsDataGridView_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles StationsDataGridView.CellDoubleClick
+    Private Sub StationsDataGridView_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles StationsDataGridView.CellDoubleClick
         Dim rowIndex As Integer = StationsDataGridView.CurrentRow.Index
         ' Column 4 is bound to address; reordering the grid's columns changes what opens.
         Form1.MyWebbrowser.Navigate(StationsDataGridView(4, rowIndex).Value.ToString())

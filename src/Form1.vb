@@ -130,7 +130,7 @@ Public Class Form1
 
     End Sub
 
-    'Override the WindProc function to intercept any windows messages from FSX 
+    'Override the DefWndProc function to intercept any windows messages from FSX 
     '- in this example, the WM_USER_SIMCONNECT message
     '
     Protected Overrides Sub DefWndProc(ByRef m As System.Windows.Forms.Message)
@@ -259,11 +259,11 @@ Public Class Form1
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         distance()
     End Sub
-    Private Sub StationsDataGridView_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles StationsDataGridView.CellDoubleClick
-        Dim xRowIdx As Integer
-        xRowIdx = StationsDataGridView.CurrentRow.Index
+    Private Sub StationsDataGridView_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles StationsDataGridView.CellDoubleClick
+        Dim rowIndex As Integer
+        rowIndex = StationsDataGridView.CurrentRow.Index
         ' Column index 4 is the address column.
-        MyWebbrowser.Navigate(StationsDataGridView.Item(4, xRowIdx).Value.ToString())
+        MyWebbrowser.Navigate(StationsDataGridView.Item(4, rowIndex).Value.ToString())
     End Sub
 
     Private Sub FillByFrequencyToolStripButton_click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FillByFrequencyToolStripButton.Click
